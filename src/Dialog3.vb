@@ -1,0 +1,18 @@
+Public Class Dialog3
+
+    ''' <summary>
+    ''' ShowDialog returns OK because DialogResult is set before Close; Enter also triggers this
+    ''' through AcceptButton.
+    ''' </summary>
+    Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK_Button.Click
+        Me.DialogResult = System.Windows.Forms.DialogResult.OK
+        Me.Close()
+    End Sub
+
+    Private Sub Cancel_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Me.DialogResult = System.Windows.Forms.DialogResult.Cancel
+        Me.Close()
+    End Sub
+
+
+End Class
